@@ -13,6 +13,8 @@ Public Class RemitosVentaDetalleDataSetTests
     End Function
 
     Private Shared Sub AssertSameLines(expected As RemitosVentaDetalleDataSet, actual As RemitosVentaDetalleDataSet)
+        Assert.Same(actual.Tables(0), actual.RemitosVentaDetalle)
+        Assert.Same(actual.RemitosVentaDetalle.Columns("Id"), actual.RemitosVentaDetalle.IdColumn)
         Assert.Equal(expected.RemitosVentaDetalle.Count, actual.RemitosVentaDetalle.Count)
         For Each row As RemitosVentaDetalleDataSet.RemitosVentaDetalleRow In expected.RemitosVentaDetalle
             Dim other = actual.RemitosVentaDetalle.FindById(row.Id)
@@ -151,8 +153,6 @@ Public Class RemitosVentaDetalleDataSetTests
         serializer.Serialize(text, ds)
         Dim back = CType(serializer.Deserialize(New StringReader(text.ToString())), RemitosVentaDetalleDataSet)
         AssertSameLines(ds, back)
-        Assert.Same(back.Tables(0), back.RemitosVentaDetalle)
-        Assert.Same(back.RemitosVentaDetalle.Columns("Id"), back.RemitosVentaDetalle.IdColumn)
     End Sub
 
     <Fact>
@@ -191,8 +191,6 @@ Public Class RemitosVentaDetalleDataSetTests
         stream.Position = 0
         Dim back = Assert.IsType(Of RemitosVentaDetalleDataSet)(formatter.Deserialize(stream))
         AssertSameLines(ds, back)
-        Assert.Same(back.Tables(0), back.RemitosVentaDetalle)
-        Assert.Same(back.RemitosVentaDetalle.Columns("Id"), back.RemitosVentaDetalle.IdColumn)
     End Sub
 
 End Class
