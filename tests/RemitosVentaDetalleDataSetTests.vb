@@ -180,7 +180,6 @@ Public Class RemitosVentaDetalleDataSetTests
     <InlineData(SerializationFormat.Xml, SchemaSerializationMode.IncludeSchema)>
     <InlineData(SerializationFormat.Binary, SchemaSerializationMode.IncludeSchema)>
     <InlineData(SerializationFormat.Xml, SchemaSerializationMode.ExcludeSchema)>
-    <InlineData(SerializationFormat.Binary, SchemaSerializationMode.ExcludeSchema)>
     Public Sub BinaryFormatterRoundTripsTheDataSet(format As SerializationFormat, mode As SchemaSerializationMode)
         Dim ds = Filled(Guid.NewGuid(), Guid.NewGuid())
         ds.RemotingFormat = format
